@@ -1,7 +1,7 @@
 Option Strict On
 Option Explicit On
 
-Imports eNotaryClient.eNotary
+Imports eNotaryClient.eNotaryOld
 
 ''' <summary>
 ''' Extends the generated clsClientData so the form can fill its Client and check whether that has
@@ -35,7 +35,7 @@ Public Class clsClientDataExtension
         MyBase.New()
         ' Client is created here, so the properties above can read Client.ClientID without a
         ' Nothing check.
-        Client = New eNotaryClient.eNotary.clsClient
+        Client = New eNotaryClient.eNotaryOld.clsClient
 
         Client.ClientID = 0
         bnClientExists = False

@@ -1,7 +1,7 @@
 Option Explicit On 
 
 Public Class clsNotaryDataExtension
-    Inherits eNotary.clsNotaryData
+    Inherits eNotaryOld.clsNotaryData
     'Constructor
     Public Sub New()
         MyBase.New()
@@ -20,7 +20,7 @@ Public Class clsNotaryDataExtension
         End Set
     End Property
     Public Function AddNotary(ByVal strFirstName As String, ByVal strMiddleName As String, ByVal strLastName As String, ByVal strNameSuffix As String, ByVal dtDateOfBirth As Date, ByVal intSocialSecurityNumber As Integer, ByVal strDriverLicenseState As String, ByVal intDriverLicenseNumber As String, ByVal strResidenceAddress As String, ByVal strResidenceCity As String, ByVal strResidenceStateCode As String, ByVal strResidencePostalCode As String, ByVal strResidenceCounty As String, ByVal strAgencyName As String, ByVal strSuretyCompany As String, ByVal strTexasResidentIndicator As String, ByVal strFelonyConvictionIndicator As String, ByVal strApplicationImage As String) As Integer
-        Dim objNotary As New eNotary.clsNotary()
+        Dim objNotary As New eNotaryOld.clsNotary()
         Dim intNewApplicationID As Integer = 0
         intNewApplicationID = intNotaryCount + 1
         objNotary.ApplicationID = intNewApplicationID
@@ -43,7 +43,7 @@ Public Class clsNotaryDataExtension
         objNotary.FelonyConvictionIndicator = strFelonyConvictionIndicator
         objNotary.ApplicationImage = strApplicationImage
         'Resize array to hold additional notary
-        Dim aryTemp() As eNotary.clsNotary = NotaryApplications
+        Dim aryTemp() As eNotaryOld.clsNotary = NotaryApplications
         ' The upper bound becomes the old count, which leaves one free slot at the end. With a
         ' count of 2, indices run 0 to 2.
         ReDim Preserve aryTemp(intNotaryCount)

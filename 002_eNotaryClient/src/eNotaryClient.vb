@@ -1,8 +1,7 @@
 Imports System.Windows.Forms.MdiLayout
 Imports System.Web
-Imports eNotaryClient.eNotary
+Imports eNotaryClient.eNotaryOld
 Imports System.IO.StreamReader
-Imports System.IO.File
 Imports System.IO
 Imports System.Convert
 Imports System.Security.Cryptography
@@ -22,7 +21,7 @@ Public Class clsFileServices
 
 
     Public Sub UploadNotaries(ByVal strFileName As String)
-        Dim objNotary() As eNotary.clsNotary 'array to store the notary data
+        Dim objNotary() As eNotaryOld.clsNotary 'array to store the notary data
         Dim strFileLine As String
         Dim objAppStream As StreamReader
         Dim strReturnValue As String
@@ -383,14 +382,14 @@ Public Class clsGuiServices
     Public Sub SendEnvelope()
         ' Creates and sends an Envelope based on the specific ClientData and the NotaryData
 
-        Dim objClientData As eNotary.clsClientData
-        Dim objNotaryData As eNotary.clsNotaryData
-        Dim objPassThrough As eNotary.eNotaryPassThrough
+        Dim objClientData As eNotaryOld.clsClientData
+        Dim objNotaryData As eNotaryOld.clsNotaryData
+        Dim objPassThrough As eNotaryOld.eNotaryPassThrough
         Dim strResponse As String
-        objPassThrough = New eNotary.eNotaryPassThrough
+        objPassThrough = New eNotaryOld.eNotaryPassThrough
 
-        objClientData = New eNotary.clsClientData
-        objNotaryData = New eNotary.clsNotaryData
+        objClientData = New eNotaryOld.clsClientData
+        objNotaryData = New eNotaryOld.clsNotaryData
         ' Kept only if the call returns without a reply being assigned; otherwise it is replaced
         ' by the service reply or the error text.
         strResponse = "OK"
