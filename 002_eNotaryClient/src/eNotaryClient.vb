@@ -109,15 +109,20 @@ Public Class clsFileServices
         strEstateTX = Trim(Replace(words(16), """", " "))
         strAppImageName = Trim(Replace(words(17), """", " "))
 
-        ' Field 17 is a path to an image file. The image is read and encoded before the notary is
-        ' added, so a missing image adds nothing for this line.
-        strB64AppImage = ToBase64(strAppImageName)
+        ' Field 17 is the Base64 image itself when RadioButton2 is checked, else a path to an image
+        ' file. The image is read and encoded before the notary is added, so a missing image adds
+        ' nothing for this line.
+        If frmeNotaryClient.RadioButton2.Checked Then
+            strB64AppImage = strAppImageName
+        Else
+            strB64AppImage = ToBase64(strAppImageName)
+        End If
 
 
         objNotaryDataExtension.AddNotary(strFirstName, strMiddleName, strLastName, strSuffix, dateDOB, intSSAN, _
-                    strDriversLicenseNo, strDriversLicenseState, strTexasResident, _
+                    strDriversLicenseState, strDriversLicenseNo, _
                     stringEstateAddr1, strEstateCity, strEstateST, strEstateZip, strEstateCnty, _
-                    strAgencyName, strSurety, strEstateTX, strB64AppImage)
+                    strAgencyName, strSurety, strTexasResident, strEstateTX, strB64AppImage)
         AddApplication = True
 
     End Function
@@ -330,7 +335,7 @@ Public Class clsGuiServices
         Dim intSSAN As Integer
         Dim strDriversLicenseState As String
         Dim strDriversLicenseNo As String
-        Dim strTexasResident As String
+        Dim strStreetAddress As String
         Dim strCity As String
         Dim strStateCode As String
         Dim strZipCode As String
@@ -352,7 +357,7 @@ Public Class clsGuiServices
         intSSAN = CInt(frmeNotaryClient.tbNotSSN.Text)
         strDriversLicenseState = frmeNotaryClient.cbNotDriverLicenseState.Text
         strDriversLicenseNo = frmeNotaryClient.tbNotDriverLicenseNo.Text
-        strTexasResident = frmeNotaryClient.cbNotTexasResident.Text
+        strStreetAddress = frmeNotaryClient.tbNotStreetAddress.Text
         strCity = frmeNotaryClient.tbNotCity.Text
         strStateCode = frmeNotaryClient.cbNotStateCode.Text
         strZipCode = frmeNotaryClient.tbNotZipCode.Text
@@ -366,7 +371,7 @@ Public Class clsGuiServices
         strB64AppImage = objFileServices.ToBase64(strApplicationImage)
 
         intNotaryCount = objNotaryDataExtension.AddNotary(strFirstName, strMiddleName, strLastName, strSuffix, dateDOB, intSSAN, _
-                    strDriversLicenseState, strDriversLicenseNo, strTexasResident, _
+                    strDriversLicenseState, strDriversLicenseNo, strStreetAddress, _
                     strCity, strStateCode, strZipCode, strCounty, _
                     strAgency, strSurety, strTexasResident2, strFelonyConviction, strB64AppImage)
 
