@@ -199,4 +199,26 @@ Public Class FormTests
         Assert.AreEqual("42", frmClient.tbCurrentClient.Text)
     End Sub
 
+    <Test>
+    Public Sub SendShowsTheServiceReply()
+        frmClient.tbAccount.Text = "1234"
+        frmClient.tbEnvelopeID.Text = "55"
+        Click(frmClient.tpClientEntry, frmClient.btnAddClient)
+        FillNotary(Path.Combine(strDir, "app.gif"))
+        Click(frmClient.tpNotaryEntry, frmClient.btnAddNotary)
+        Click(frmClient.tpEnvelopeTransmission, frmClient.btnSend)
+        Assert.AreEqual("Client 1234, envelope 55: 1 application(s) queued; ApplicationID 1, LastName Lee, image 10 bytes", frmClient.tbResponse.Text)
+    End Sub
+
+    <Test>
+    Public Sub SendShowsTheFaultDetails()
+        frmClient.RadioButton2.Checked = True
+        frmClient.tbUploadFileName.Text = WriteUpload("not*base64", "Ray")
+        Click(frmClient.tpFileUpload, frmClient.btnFileUpload)
+        Click(frmClient.tpEnvelopeTransmission, frmClient.btnSend)
+        StringAssert.StartsWith("Message 1: ", frmClient.tbResponse.Text)
+        StringAssert.Contains("application 1 is not Base64", frmClient.tbResponse.Text)
+        StringAssert.Contains(vbCrLf & "Message 2: ", frmClient.tbResponse.Text)
+    End Sub
+
 End Class
