@@ -40,6 +40,12 @@ Public Class FormTests
         btnButton.PerformClick()
     End Sub
 
+    Private Sub AddClient(ByVal strAccount As String, ByVal strEnvelopeID As String)
+        frmClient.tbAccount.Text = strAccount
+        frmClient.tbEnvelopeID.Text = strEnvelopeID
+        Click(frmClient.tpClientEntry, frmClient.btnAddClient)
+    End Sub
+
     Private Sub FillNotary(ByVal strImage As String)
         frmClient.tbNotFirstName.Text = "Ann"
         frmClient.tbNotLastName.Text = "Lee"
@@ -76,9 +82,7 @@ Public Class FormTests
 
     <Test>
     Public Sub ClientAddShowsTheAccount()
-        frmClient.tbAccount.Text = "1234"
-        frmClient.tbEnvelopeID.Text = "55"
-        Click(frmClient.tpClientEntry, frmClient.btnAddClient)
+        AddClient("1234", "55")
         Assert.AreEqual("1234", frmClient.tbCurrentClient.Text)
     End Sub
 
@@ -187,9 +191,7 @@ Public Class FormTests
 
     <Test>
     Public Sub SwitchingTabsRefreshesClientAndCounts()
-        frmClient.tbAccount.Text = "42"
-        frmClient.tbEnvelopeID.Text = "1"
-        Click(frmClient.tpClientEntry, frmClient.btnAddClient)
+        AddClient("42", "1")
         frmClient.tbUploadFileName.Text = WriteUpload(Path.Combine(strDir, "app.gif"), "Ray", "Cruz")
         Click(frmClient.tpFileUpload, frmClient.btnFileUpload)
         frmClient.tbCurrentClient.Text = ""
@@ -201,9 +203,7 @@ Public Class FormTests
 
     <Test>
     Public Sub SendShowsTheServiceReply()
-        frmClient.tbAccount.Text = "1234"
-        frmClient.tbEnvelopeID.Text = "55"
-        Click(frmClient.tpClientEntry, frmClient.btnAddClient)
+        AddClient("1234", "55")
         FillNotary(Path.Combine(strDir, "app.gif"))
         Click(frmClient.tpNotaryEntry, frmClient.btnAddNotary)
         Click(frmClient.tpEnvelopeTransmission, frmClient.btnSend)
