@@ -182,7 +182,12 @@ Public Class FormTests
 
     <Test>
     Public Sub UploadOfMissingFileShowsErrorAndEmptiesBatch()
-        objFileServices.UploadNotaries(WriteUpload(Path.Combine(strDir, "app.gif"), "Ray"))
+        Dim strFile As String = WriteUpload(Path.Combine(strDir, "app.gif"), "Ray")
+        objFileServices.UploadNotaries(strFile)
+        ' The file is released after an upload that finishes and after one that fails on a line.
+        File.WriteAllText(strFile, "short,line")
+        objFileServices.UploadNotaries(strFile)
+        File.WriteAllText(strFile, "")
         objFileServices.UploadNotaries(Path.Combine(strDir, "none.csv"))
         StringAssert.Contains("none.csv", frmClient.Text)
         Assert.AreEqual(0, objNotaryData.NotaryApplications.Length)

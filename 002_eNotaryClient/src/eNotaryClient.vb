@@ -23,7 +23,7 @@ Public Class clsFileServices
     Public Sub UploadNotaries(ByVal strFileName As String)
         Dim objNotary() As eNotaryOld.clsNotary 'array to store the notary data
         Dim strFileLine As String
-        Dim objAppStream As StreamReader
+        Dim objAppStream As StreamReader = Nothing
         Dim strReturnValue As String
         Dim Ex As Exception
 
@@ -55,6 +55,9 @@ Public Class clsFileServices
             'Write the error message to the statusbar
             frmeNotaryClient.Text = strReturnValue
 
+        Finally
+            ' Closing the reader releases the file, whether the upload finished or failed.
+            If Not objAppStream Is Nothing Then objAppStream.Close()
         End Try
         Cursor.Current = Cursors.Default
     End Sub
