@@ -4,7 +4,7 @@
 # (under Xvfb where there is no display), and stops the stand-in when the program closes.
 set -e
 cd "$(dirname "$0")"
-bin=002_eNotaryClient/src/bin/Debug/net48
+bin=eNotaryClient/bin/Debug/net48
 dotnet build eNotaryClient.slnx
 cp stubs/eNotaryClient.exe.config $bin/
 mono stubs/bin/Debug/net48/eNotaryService.exe 8731 &
