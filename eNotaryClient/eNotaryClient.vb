@@ -70,12 +70,12 @@ Public Class clsFileServices
         Dim intSSAN As Integer
         Dim strSuffix As String
         Dim strLastName As String
-        Dim stringEstateAddr1 As String
-        Dim strEstateTX As String
-        Dim strEstateCnty As String
-        Dim strEstateZip As String
-        Dim strEstateST As String
-        Dim strEstateCity As String
+        Dim strResidenceAddress As String
+        Dim strFelonyConviction As String
+        Dim strResidenceCounty As String
+        Dim strResidencePostalCode As String
+        Dim strResidenceStateCode As String
+        Dim strResidenceCity As String
         Dim strAgencyName As String
         Dim strSurety As String
         Dim strTexasResident As String
@@ -102,14 +102,14 @@ Public Class clsFileServices
         strDriversLicenseState = Trim(Replace(words(6), """", " "))
         strDriversLicenseNo = Trim(Replace(words(7), """", " "))
         strTexasResident = Trim(Replace(words(8), """", " "))
-        stringEstateAddr1 = Trim(Replace(words(9), """", " "))
-        strEstateCity = Trim(Replace(words(10), """", " "))
-        strEstateST = Trim(Replace(words(11), """", " "))
-        strEstateZip = Trim(Replace(words(12), """", " "))
-        strEstateCnty = Trim(Replace(words(13), """", " "))
+        strResidenceAddress = Trim(Replace(words(9), """", " "))
+        strResidenceCity = Trim(Replace(words(10), """", " "))
+        strResidenceStateCode = Trim(Replace(words(11), """", " "))
+        strResidencePostalCode = Trim(Replace(words(12), """", " "))
+        strResidenceCounty = Trim(Replace(words(13), """", " "))
         strAgencyName = Trim(Replace(words(14), """", " "))
         strSurety = Trim(Replace(words(15), """", " "))
-        strEstateTX = Trim(Replace(words(16), """", " "))
+        strFelonyConviction = Trim(Replace(words(16), """", " "))
         strAppImageName = Trim(Replace(words(17), """", " "))
 
         ' Field 17 is the Base64 image itself when RadioButton2 is checked, else a path to an image
@@ -124,8 +124,8 @@ Public Class clsFileServices
 
         objNotaryDataExtension.AddNotary(strFirstName, strMiddleName, strLastName, strSuffix, dateDOB, intSSAN, _
                     strDriversLicenseState, strDriversLicenseNo, _
-                    stringEstateAddr1, strEstateCity, strEstateST, strEstateZip, strEstateCnty, _
-                    strAgencyName, strSurety, strTexasResident, strEstateTX, strB64AppImage)
+                    strResidenceAddress, strResidenceCity, strResidenceStateCode, strResidencePostalCode, strResidenceCounty, _
+                    strAgencyName, strSurety, strTexasResident, strFelonyConviction, strB64AppImage)
         AddApplication = True
 
     End Function
@@ -259,9 +259,9 @@ Public Class clsGuiServices
         Dim strPhoneExtension As String
         Dim strFax As String
         Dim strEMail As String
-        Dim intpTypeIndex As Integer
-        Dim intctypeIdx As Integer
-        Dim intcType As Integer
+        Dim intPaymentTypeIndex As Integer
+        Dim intCardTypeIndex As Integer
+        Dim intCardType As Integer
         Dim strCardNum As String
         Dim intExpYr As Integer
         Dim intExpMo As Integer
@@ -273,20 +273,20 @@ Public Class clsGuiServices
         strPassword = frmeNotaryClient.tbPassword.Text
 
         'Payment: Need to make sure that they choose one of the  2 options or use default
-        intpTypeIndex = frmeNotaryClient.cbPaymentType.SelectedIndex 
+        intPaymentTypeIndex = frmeNotaryClient.cbPaymentType.SelectedIndex 
         ' Index 0 maps to 3 and index 1 maps to 4. Any other index, including -1 when nothing is
         ' selected, maps to 5.
-        If intpTypeIndex = 0 Then 
+        If intPaymentTypeIndex = 0 Then 
             intPaytype = 3 
-        ElseIf intpTypeIndex = 1 Then 
+        ElseIf intPaymentTypeIndex = 1 Then 
             intPaytype = 4 
         Else 
             intPaytype = 5
         End If
 
-        intctypeIdx = frmeNotaryClient.cbCardType.SelectedIndex
+        intCardTypeIndex = frmeNotaryClient.cbCardType.SelectedIndex
         ' The card type is one-based, so no selection (-1) is sent as 0.
-        intcType = intctypeIdx + 1 'Convert to Others value
+        intCardType = intCardTypeIndex + 1 'Convert to Others value
         strCardNum = frmeNotaryClient.tbCardNumber.Text
         'Check if ComboBox text is numeric
         If IsNumeric(frmeNotaryClient.cbExpiryYear.Text) Then
@@ -320,7 +320,7 @@ Public Class clsGuiServices
         strFax = frmeNotaryClient.tbFaxNumber.Text
         strEMail = frmeNotaryClient.tbEMail.Text
 
-        objClientDataExtension.AddClient(intAccount, strPassword, intPaytype, intcType, _
+        objClientDataExtension.AddClient(intAccount, strPassword, intPaytype, intCardType, _
                             strCardNum, intExpYr, intExpMo, intEnvelopeID, strRunMode, strBusinessName, _
                             strFirstName, strMiddleName, strLastName, strSuffix, strAddress1, strAddress2, _
                             strCity, strStateCode, strPostalCode, strPostalCodeExtension, strCountry, _
@@ -345,7 +345,7 @@ Public Class clsGuiServices
         Dim strCounty As String
         Dim strAgency As String
         Dim strSurety As String
-        Dim strTexasResident2 As String
+        Dim strTexasResident As String
         Dim strFelonyConviction As String
         Dim strApplicationImage As String
         Dim strB64AppImage As String
@@ -367,7 +367,7 @@ Public Class clsGuiServices
         strCounty = frmeNotaryClient.cbNotCounty.Text
         strAgency = frmeNotaryClient.tbNotAgency.Text
         strSurety = frmeNotaryClient.tbNotSuretyCompany.Text
-        strTexasResident2 = frmeNotaryClient.cbNotTexasResident.Text
+        strTexasResident = frmeNotaryClient.cbNotTexasResident.Text
         strFelonyConviction = frmeNotaryClient.cbNotFelonyConviction.Text
         strApplicationImage = frmeNotaryClient.tbNotApplicationImage.Text
         ' The image is encoded before AddNotary, so a bad image path leaves the batch unchanged.
@@ -376,7 +376,7 @@ Public Class clsGuiServices
         intNotaryCount = objNotaryDataExtension.AddNotary(strFirstName, strMiddleName, strLastName, strSuffix, dateDOB, intSSAN, _
                     strDriversLicenseState, strDriversLicenseNo, strStreetAddress, _
                     strCity, strStateCode, strZipCode, strCounty, _
-                    strAgency, strSurety, strTexasResident2, strFelonyConviction, strB64AppImage)
+                    strAgency, strSurety, strTexasResident, strFelonyConviction, strB64AppImage)
 
         AddNotary = intNotaryCount
 
