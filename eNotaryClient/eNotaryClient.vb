@@ -1,10 +1,5 @@
-Imports System.Windows.Forms.MdiLayout
-Imports System.Web
 Imports eNotaryClient.eNotaryOld
-Imports System.IO.StreamReader
 Imports System.IO
-Imports System.Convert
-Imports System.Security.Cryptography
 
 ''' <summary>
 ''' Reads a comma-separated applicant file and image files into the shared notary data object.

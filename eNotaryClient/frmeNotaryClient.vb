@@ -1,5 +1,3 @@
-Imports System.Xml.Serialization
-
 Public Class frmeNotaryClient
 
     Private objClientDataExtension As New clsClientDataExtension
