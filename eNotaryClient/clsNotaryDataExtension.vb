@@ -21,9 +21,7 @@ Public Class clsNotaryDataExtension
     End Property
     Public Function AddNotary(ByVal strFirstName As String, ByVal strMiddleName As String, ByVal strLastName As String, ByVal strNameSuffix As String, ByVal dtDateOfBirth As Date, ByVal intSocialSecurityNumber As Integer, ByVal strDriverLicenseState As String, ByVal strDriverLicenseNumber As String, ByVal strResidenceAddress As String, ByVal strResidenceCity As String, ByVal strResidenceStateCode As String, ByVal strResidencePostalCode As String, ByVal strResidenceCounty As String, ByVal strAgencyName As String, ByVal strSuretyCompany As String, ByVal strTexasResidentIndicator As String, ByVal strFelonyConvictionIndicator As String, ByVal strApplicationImage As String) As Integer
         Dim objNotary As New eNotaryOld.clsNotary()
-        Dim intNewApplicationID As Integer = 0
-        intNewApplicationID = intNotaryCount + 1
-        objNotary.ApplicationID = intNewApplicationID
+        objNotary.ApplicationID = intNotaryCount + 1
         objNotary.FirstName = strFirstName
         objNotary.MiddleName = strMiddleName
         objNotary.LastName = strLastName

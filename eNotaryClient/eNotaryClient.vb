@@ -19,8 +19,6 @@ Public Class clsFileServices
         Dim objNotary() As eNotaryOld.clsNotary 'array to store the notary data
         Dim strFileLine As String
         Dim objAppStream As StreamReader = Nothing
-        Dim strReturnValue As String
-        Dim Ex As Exception
 
         Cursor.Current = Cursors.WaitCursor
         Try
@@ -42,13 +40,11 @@ Public Class clsFileServices
                 frmeNotaryClient.tbUploadedNotaries.Text = objNotaryDataExtension.NotaryCount.ToString
                 strFileLine = objAppStream.ReadLine
             Loop
-        Catch Ex
+        Catch Ex As Exception
             ' Any failure, such as a missing file, a short line or a bad date, ends the upload.
             ' Applications added before it stay in the batch.
-            strReturnValue = Ex.Message
-
-            'Write the error message to the statusbar
-            frmeNotaryClient.Text = strReturnValue
+            'Write the error message to the title bar
+            frmeNotaryClient.Text = Ex.Message
 
         Finally
             ' Closing the reader releases the file, whether the upload finished or failed.
@@ -132,15 +128,12 @@ Public Class clsFileServices
     Public Function ToBase64(ByRef strFileName As String) As String
         Dim intFileLength As Integer
         Dim bytArray() As Byte
-        Dim strB64Return As String
 
         ' Get the length of the file.
         intFileLength = CInt(FileLen(strFileName))
         ReDim bytArray(intFileLength - 1)
         bytArray = My.Computer.FileSystem.ReadAllBytes(strFileName)
-        strB64Return = Convert.ToBase64String(bytArray)
-
-        ToBase64 = strB64Return
+        ToBase64 = Convert.ToBase64String(bytArray)
 
     End Function
 End Class
@@ -344,7 +337,6 @@ Public Class clsGuiServices
         Dim strFelonyConviction As String
         Dim strApplicationImage As String
         Dim strB64AppImage As String
-        Dim intNotaryCount As Integer
 
         strFirstName = frmeNotaryClient.tbNotFirstName.Text
         strMiddleName = frmeNotaryClient.tbNotMiddleName.Text
@@ -368,12 +360,10 @@ Public Class clsGuiServices
         ' The image is encoded before AddNotary, so a bad image path leaves the batch unchanged.
         strB64AppImage = objFileServices.ToBase64(strApplicationImage)
 
-        intNotaryCount = objNotaryDataExtension.AddNotary(strFirstName, strMiddleName, strLastName, strSuffix, dateDOB, intSSAN, _
+        AddNotary = objNotaryDataExtension.AddNotary(strFirstName, strMiddleName, strLastName, strSuffix, dateDOB, intSSAN, _
                     strDriversLicenseState, strDriversLicenseNo, strStreetAddress, _
                     strCity, strStateCode, strZipCode, strCounty, _
                     strAgency, strSurety, strTexasResident, strFelonyConviction, strB64AppImage)
-
-        AddNotary = intNotaryCount
 
     End Function
 

@@ -51,8 +51,7 @@ Public Class frmeNotaryClient
     End Sub
 
     Private Sub btnAddNotary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddNotary.Click
-        Dim notaryCount As Int32 = objGUIServices.AddNotary()
-        tbNotaryCount.Text = notaryCount.ToString
+        tbNotaryCount.Text = objGUIServices.AddNotary().ToString
     End Sub
 
     Private Sub btnFileUpload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFileUpload.Click
