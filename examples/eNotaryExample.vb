@@ -1,7 +1,8 @@
 ' One short example for the proxy libraries eNotaryClient.eNotary1 and
 ' eNotaryClient.us.tx.state.sos.enotary: one client and one notary application, built with each
 ' library's own data classes, are queued through eNotary1 synchronously with the client's IP and
-' through us.tx.state.sos.enotary asynchronously. Each proxy takes its address from its part's settings (App.config).
+' through us.tx.state.sos.enotary asynchronously. Each proxy takes its address from its part's
+' settings (App.config).
 Imports eNotary1 = eNotaryClient.eNotary1
 Imports enotary = eNotaryClient.us.tx.state.sos.enotary
 
@@ -15,7 +16,8 @@ Module modExample
         Dim objNotaryData1 As New eNotary1.clsNotaryData With {.NotaryApplications = {New eNotary1.clsNotary With {.ApplicationID = 1, .LastName = "Lee", .ApplicationImage = strImage}}}
         Console.WriteLine("eNotary1: " & New eNotary1.eNotary().QueueApplications(objClientData1, objNotaryData1, "127.0.0.1"))
 
-        ' us.tx.state.sos.enotary: the pass-through service, called asynchronously; its Completed event brings the reply
+        ' us.tx.state.sos.enotary: the pass-through service, called asynchronously; its Completed
+        ' event brings the reply
         Dim objClientData4 As New enotary.clsClientData With {.Client = New enotary.clsClient With {.ClientID = 1002, .EnvelopeID = 2, .LastName = "Roe"}}
         Dim objNotaryData4 As New enotary.clsNotaryData With {.NotaryApplications = {New enotary.clsNotary With {.ApplicationID = 1, .LastName = "Kim", .ApplicationImage = strImage}}}
         Dim objPassThrough As New enotary.eNotaryPassThrough

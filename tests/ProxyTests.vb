@@ -2,7 +2,8 @@ Imports eNotary1 = eNotaryClient.eNotary1
 Imports enotary = eNotaryClient.us.tx.state.sos.enotary
 
 ''' <summary>
-''' The proxy libraries eNotaryClient.eNotary1 and eNotaryClient.us.tx.state.sos.enotary, each queuing one application with the stand-in service.
+''' The proxy libraries eNotaryClient.eNotary1 and eNotaryClient.us.tx.state.sos.enotary, each
+''' queuing one application with the stand-in service.
 ''' </summary>
 <TestFixture>
 Public Class ProxyTests
